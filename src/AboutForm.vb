@@ -1,0 +1,3 @@
+Class AboutForm
+
+End Class
