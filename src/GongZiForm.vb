@@ -271,7 +271,7 @@ Public Class GongZiForm
             ' 2-pixel margin. Only DataGridView1 and DataGridView2 number their rows.
             Dim localRect As New System.Drawing.Rectangle(e.RowBounds.Left, e.RowBounds.Top, dgv_This.RowHeadersWidth, e.RowBounds.Height)
             localRect.Inflate(-2, -2)
-            TextRenderer.DrawText(e.Graphics, (e.RowIndex + 1).ToString, e.InheritedRowStyle.Font, localRect, e.InheritedRowStyle.ForeColor, TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
+            TextRenderer.DrawText(e.Graphics, (e.RowIndex + 1).ToString, If(e.InheritedRowStyle.Font, dgv_This.DefaultCellStyle.Font), localRect, If(e.InheritedRowStyle.ForeColor.IsEmpty, dgv_This.DefaultCellStyle.ForeColor, e.InheritedRowStyle.ForeColor), TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
         End If
     End Sub
     Private Sub DataGridView2_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView2.RowPostPaint
@@ -279,7 +279,7 @@ Public Class GongZiForm
         If dgv_This.RowHeadersVisible Then
             Dim localRect As New System.Drawing.Rectangle(e.RowBounds.Left, e.RowBounds.Top, dgv_This.RowHeadersWidth, e.RowBounds.Height)
             localRect.Inflate(-2, -2)
-            TextRenderer.DrawText(e.Graphics, (e.RowIndex + 1).ToString, e.InheritedRowStyle.Font, localRect, e.InheritedRowStyle.ForeColor, TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
+            TextRenderer.DrawText(e.Graphics, (e.RowIndex + 1).ToString, If(e.InheritedRowStyle.Font, dgv_This.DefaultCellStyle.Font), localRect, If(e.InheritedRowStyle.ForeColor.IsEmpty, dgv_This.DefaultCellStyle.ForeColor, e.InheritedRowStyle.ForeColor), TextFormatFlags.Right Or TextFormatFlags.VerticalCenter)
         End If
     End Sub
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged

@@ -1,0 +1,18 @@
+CREATE TABLE [VIP（一对一）] (姓名 TEXT);
+CREATE TABLE [VIP（一对二）] (姓名 TEXT);
+CREATE TABLE [小班（小学及初中）] (姓名 TEXT);
+CREATE TABLE [小班（高中及口语）] (姓名 TEXT);
+CREATE TABLE [4人导师小班（小学及初中）] (姓名 TEXT);
+CREATE TABLE [4人导师小班（高中）] (姓名 TEXT);
+CREATE TABLE 基本工资及绩效设置 (试用期基本工资 REAL, 转正后基本工资 REAL, 试用期绩效工资 REAL, 转正后绩效工资 REAL);
+CREATE TABLE 溢出人数计算方法 (人数下限 REAL, 人数上限 REAL, 溢出工资 REAL);
+CREATE TABLE Vip人数换算方法 (时间下限 REAL, 时间上限 REAL, 人数 REAL);
+CREATE TABLE [1对2人数换算方法] (时间下限 REAL, 时间上限 REAL, 人数 REAL);
+CREATE TABLE 小班人数换算方法 (时间下限 REAL, 时间上限 REAL, 小学及初中班 REAL, 高中及口语班 REAL);
+CREATE TABLE [4人导师小班人数换算方法] (时间下限 REAL, 时间上限 REAL, 小学及初中班 REAL, 高中及口语班 REAL);
+CREATE TABLE 社保比例设置 (名称 TEXT PRIMARY KEY, 养老 REAL, 医疗 REAL, 失业 REAL, 工伤 REAL, 生育 REAL, 公积 REAL, 大病统筹 REAL, 每月缴费基数 REAL);
+CREATE TABLE 密码 (名称 TEXT PRIMARY KEY, 密码 TEXT);
+INSERT INTO 基本工资及绩效设置 VALUES (0, 0, 0, 0);
+INSERT INTO 社保比例设置 VALUES ('个人', 0, 0, 0, 0, 0, 0, 0, 0);
+INSERT INTO 社保比例设置 VALUES ('单位', 0, 0, 0, 0, 0, 0, 0, 0);
+INSERT INTO 密码 VALUES ('控制面板', '123456');

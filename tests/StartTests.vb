@@ -1,0 +1,26 @@
+Public Class StartTests
+    Inherits ProgramTest
+
+    Private Class Start
+        Inherits Program.MyApplication
+
+        Function MainFormMade() As Form
+            OnCreateMainForm()
+            Return MainForm
+        End Function
+    End Class
+
+    <Fact>
+    Sub StartOpensTheMainWindowOnTheDatabase()
+        Given("INSERT INTO [VIP（一对一）] VALUES ('张三')")
+        Dim window As Form = New Start().MainFormMade()
+        Assert.Same(Program.Forms.GongZiForm, window)
+        window.Show()
+        With Program.Forms.GongZiForm
+            Assert.Equal("张三", .DataGridView1.Rows(0).Cells(0).Value)
+            Assert.Equal(2, .DataGridView1.RowCount)
+            Assert.Equal("三班", .DataGridView3.Rows(18).Cells(1).Value)
+            Assert.True(.DataGridView4.Rows(36).ReadOnly)
+        End With
+    End Sub
+End Class
