@@ -286,9 +286,11 @@ Public Class GongZiForm
         With DataGridView1
             If e.RowIndex >= 0 Then
                 If e.ColumnIndex = 1 Then
-                    ' Non-numeric hours are wiped so that no count is computed from them.
+                    ' Non-numeric hours are wiped so that no count is computed from them. Nothing, not
+                    ' "": Mono's DataGridView holds no value in the new row and raises this event again
+                    ' for any other value set there.
                     If Not IsNumeric(.Rows(e.RowIndex).Cells(1).Value) Then
-                        .Rows(e.RowIndex).Cells(1).Value = ""
+                        .Rows(e.RowIndex).Cells(1).Value = Nothing
                         Exit Sub
                     End If
                     Dim hour As Single
@@ -330,7 +332,7 @@ Public Class GongZiForm
             If e.RowIndex >= 0 Then
                 If e.ColumnIndex = 1 Then
                     If Not IsNumeric(.Rows(e.RowIndex).Cells(1).Value) Then
-                        .Rows(e.RowIndex).Cells(1).Value = ""
+                        .Rows(e.RowIndex).Cells(1).Value = Nothing
                         Exit Sub
                     End If
                     Dim hour As Single
@@ -429,29 +431,31 @@ Public Class GongZiForm
             End If
         End With
     End Sub
-    Private Sub DataGridView1_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView1.UserDeletedRow
+    Private Sub DataGridView1_UserDeletedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.UserDeletedRow, DataGridView1.RowsRemoved
+        ' Mono's DataGridView raises no UserDeletedRow when the user deletes a row; RowsRemoved
+        ' follows every removal there and on Windows.
         JiSuanRenShu(RenShuTextBox1, DataGridView1)
         ' After a row is deleted, the grand total is shown without the half-up rounding used on
         ' edits.
         RenShuTextBox.Text = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
     End Sub
-    Private Sub DataGridView2_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView2.UserDeletedRow
+    Private Sub DataGridView2_UserDeletedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView2.UserDeletedRow, DataGridView2.RowsRemoved
         JiSuanRenShu(RenShuTextBox2, DataGridView2)
         RenShuTextBox.Text = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
     End Sub
-    Private Sub DataGridView3_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView3.UserDeletedRow
+    Private Sub DataGridView3_UserDeletedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView3.UserDeletedRow, DataGridView3.RowsRemoved
         JiSuanRenShu(RenShuTextBox3, DataGridView3)
         RenShuTextBox.Text = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
     End Sub
-    Private Sub DataGridView4_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView4.UserDeletedRow
+    Private Sub DataGridView4_UserDeletedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView4.UserDeletedRow, DataGridView4.RowsRemoved
         JiSuanRenShu(RenShuTextBox4, DataGridView4)
         RenShuTextBox.Text = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
     End Sub
-    Private Sub DataGridView5_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView5.UserDeletedRow
+    Private Sub DataGridView5_UserDeletedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView5.UserDeletedRow, DataGridView5.RowsRemoved
         JiSuanRenShu(RenShuTextBox5, DataGridView5)
         RenShuTextBox.Text = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
     End Sub
-    Private Sub DataGridView6_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView6.UserDeletedRow
+    Private Sub DataGridView6_UserDeletedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView6.UserDeletedRow, DataGridView6.RowsRemoved
         JiSuanRenShu(RenShuTextBox6, DataGridView6)
         RenShuTextBox.Text = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
     End Sub

@@ -34,9 +34,11 @@ Public MustInherit Class ProgramTest
 
     ''' <summary>The main window as the program's start shows it.</summary>
     Protected Function MainWindow() As GongZiForm
-        Program.Forms.GongZiForm.Show()
-        Return Program.Forms.GongZiForm
+        Window = Program.Forms.GongZiForm
+        Window.Show()
+        Return Window
     End Function
+    Private Window As GongZiForm
 
     ''' <summary>
     ''' Runs the steps in turn, each until it returns True, from the message loop of whatever
@@ -58,7 +60,7 @@ Public MustInherit Class ProgramTest
         If Now > Deadline Then
             ' A step that never came: close what is open so that the test fails instead of hanging.
             Steps.Clear()
-            For Each form As Form In Application.OpenForms
+            For Each form As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                 If form.Modal Then form.Close()
             Next
         End If
@@ -87,9 +89,15 @@ Public MustInherit Class ProgramTest
                End Function
     End Function
 
+    ''' <summary>Raises a control's event as Windows Forms does, through its protected On… method.</summary>
+    Protected Shared Function Raise(ByVal control As Control, ByVal method As String, ByVal ParamArray args() As Object) As Object
+        Return control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, args)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         ' Closing the main window runs Disconnect, which lets go of Data.mdb.
-        If Conn IsNot Nothing Then Program.Forms.GongZiForm.Close()
+        If Window IsNot Nothing Then Window.Close()
+        If Conn IsNot Nothing Then Disconnect()
         Program.Forms.GongZiForm = Nothing
         IO.File.Delete(DataFile)
     End Sub
