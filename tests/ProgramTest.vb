@@ -12,9 +12,10 @@ Public MustInherit Class ProgramTest
     Private ReadOnly DataFile As String = IO.Path.Combine(Application.StartupPath, "Data.mdb")
     ''' <summary>The text of each message box answered so far.</summary>
     Protected ReadOnly Shown As New List(Of String)
-    Private ReadOnly Steps As New Queue(Of Func(Of Boolean))
+    Private ReadOnly Steps As New Queue(Of Tuple(Of Func(Of Boolean), Action))
     Private WithEvents Ticker As New Timer With {.Interval = 20}
     Private Deadline As Date
+    Private Pending As Boolean
 
     Protected Sub New()
         IO.File.Delete(DataFile)
@@ -41,10 +42,10 @@ Public MustInherit Class ProgramTest
     Private Window As GongZiForm
 
     ''' <summary>
-    ''' Runs the steps in turn, each until it returns True, from the message loop of whatever
-    ''' modal window is open, then runs the action that opens it.
+    ''' Runs the action, and meanwhile each step in turn once it is ready, from the message loop of
+    ''' whatever modal window is open then.
     ''' </summary>
-    Protected Sub Run(ByVal action As Action, ByVal ParamArray later() As Func(Of Boolean))
+    Protected Sub Run(ByVal action As Action, ByVal ParamArray later() As Tuple(Of Func(Of Boolean), Action))
         For Each one In later
             Steps.Enqueue(one)
         Next
@@ -56,7 +57,16 @@ Public MustInherit Class ProgramTest
     End Sub
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
-        If Steps.Count > 0 AndAlso Steps.Peek()() Then Steps.Dequeue()
+        ' Mono runs no tick while one is running, so a step runs from the message queue, where it
+        ' may open a modal window of its own, whose loop runs the next steps.
+        If Not Pending AndAlso Steps.Count > 0 AndAlso Steps.Peek().Item1.Invoke() Then
+            Dim act As Action = Steps.Dequeue().Item2
+            Pending = True
+            Application.OpenForms(0).BeginInvoke(Sub()
+                                                     Pending = False
+                                                     act()
+                                                 End Sub)
+        End If
         If Now > Deadline Then
             ' A step that never came: close what is open so that the test fails instead of hanging.
             Steps.Clear()
@@ -66,27 +76,24 @@ Public MustInherit Class ProgramTest
         End If
     End Sub
 
-    ''' <summary>A step that answers the open message box and keeps its text.</summary>
-    Protected Function Answer(ByVal result As DialogResult) As Func(Of Boolean)
-        Return Function()
-                   For Each form As Form In Application.OpenForms
-                       If form.GetType().Name = "MessageBoxForm" AndAlso form.Visible Then
-                           Shown.Add(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form))
-                           form.DialogResult = result
-                           Return True
-                       End If
-                   Next
-                   Return False
-               End Function
+    Private Shared Function MessageBoxShown() As Form
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(form) form.GetType().Name = "MessageBoxForm" AndAlso form.Visible)
     End Function
 
-    ''' <summary>A step that acts on a window once it is shown.</summary>
-    Protected Function OnShown(ByVal window As Form, ByVal act As Action) As Func(Of Boolean)
-        Return Function()
-                   If Not window.Visible Then Return False
-                   act()
-                   Return True
-               End Function
+    ''' <summary>A step that answers the message box shown and keeps its text.</summary>
+    Protected Function Answer(ByVal result As DialogResult) As Tuple(Of Func(Of Boolean), Action)
+        Return Tuple.Create(Of Func(Of Boolean), Action)(
+            Function() MessageBoxShown() IsNot Nothing,
+            Sub()
+                Dim box As Form = MessageBoxShown()
+                Shown.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                box.DialogResult = result
+            End Sub)
+    End Function
+
+    ''' <summary>A step that acts on a window once it is shown on top.</summary>
+    Protected Function OnShown(ByVal window As Form, ByVal act As Action) As Tuple(Of Func(Of Boolean), Action)
+        Return Tuple.Create(Of Func(Of Boolean), Action)(Function() Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(form) form.Visible) Is window, act)
     End Function
 
     ''' <summary>Raises a control's event as Windows Forms does, through its protected On… method.</summary>
@@ -99,6 +106,10 @@ Public MustInherit Class ProgramTest
         If Window IsNot Nothing Then Window.Close()
         If Conn IsNot Nothing Then Disconnect()
         Program.Forms.GongZiForm = Nothing
+        Program.Forms.PassWordForm = Nothing
+        Program.Forms.XiuGaiMiMaForm = Nothing
+        Program.Forms.BiaoZhunForm = Nothing
+        Program.Forms.AboutForm = Nothing
         IO.File.Delete(DataFile)
     End Sub
 End Class
