@@ -138,11 +138,12 @@ Public Class DialogTests
         Run(Sub() Program.Forms.BiaoZhunForm.ShowDialog(),
             OnShown(Program.Forms.BiaoZhunForm, Sub()
                                                     grid.Rows(0).Cells(2).Value = "一个"
-                                                    cells.Add(grid.Rows(0).Cells(2).Value)
+                                                    cells.Add(grid.Rows(0).Cells(2).FormattedValue)
                                                     grid.Rows(0).Cells(1).Value = "1"
-                                                    cells.Add(grid.Rows(0).Cells(1).Value)
+                                                    cells.Add(grid.Rows(0).Cells(1).FormattedValue)
                                                     grid.Rows(0).Cells(1).Value = "2"
-                                                    cells.Add(grid.Rows(0).Cells(1).Value)
+                                                    cells.Add(grid.Rows(0).Cells(1).FormattedValue)
+                                                    grid.Rows(grid.NewRowIndex).Cells(0).Value = "一"
                                                     Program.Forms.BiaoZhunForm.Close()
                                                 End Sub),
             Answer(DialogResult.OK))
