@@ -315,11 +315,11 @@ Public Class BiaoZhunForm
     Private Sub DataGridView_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles XiaoBanDataGridView.CellValueChanged, VipDataGridView.CellValueChanged, YiChuRenShuDataGridView.CellValueChanged, VIP2DataGridView.CellValueChanged, DaoShiDataGridView.CellValueChanged
         ' Header cells give row index -1 and are ignored.
         If e.RowIndex >= 0 Then
-            ' Non-numeric input is cleared, so only numbers or blanks reach Val when saving. Nothing,
-            ' not "": Mono's DataGridView holds no value in the new row and raises this event again
-            ' for any other value set there.
-            If Not IsNumeric(sender.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) Then
-                sender.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Nothing
+            ' Non-numeric input is cleared, so only numbers or blanks reach Val when saving. Mono's
+            ' DataGridView reads Nothing from its new row while a value is set there; clearing that
+            ' would erase the value and raise this event again.
+            If Not IsNumeric(sender.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) AndAlso sender.Rows(e.RowIndex).Cells(e.ColumnIndex).Value IsNot Nothing Then
+                sender.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = ""
                 Exit Sub
             End If
             ' The check runs only when the upper bound is edited. Equal bounds are accepted, and

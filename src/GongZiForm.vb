@@ -286,11 +286,11 @@ Public Class GongZiForm
         With DataGridView1
             If e.RowIndex >= 0 Then
                 If e.ColumnIndex = 1 Then
-                    ' Non-numeric hours are wiped so that no count is computed from them. Nothing, not
-                    ' "": Mono's DataGridView holds no value in the new row and raises this event again
-                    ' for any other value set there.
-                    If Not IsNumeric(.Rows(e.RowIndex).Cells(1).Value) Then
-                        .Rows(e.RowIndex).Cells(1).Value = Nothing
+                    ' Non-numeric hours are wiped so that no count is computed from them. Mono's
+                    ' DataGridView reads Nothing from its new row while a value is set there; wiping
+                    ' that would erase the value and raise this event again.
+                    If Not IsNumeric(.Rows(e.RowIndex).Cells(1).Value) AndAlso .Rows(e.RowIndex).Cells(1).Value IsNot Nothing Then
+                        .Rows(e.RowIndex).Cells(1).Value = ""
                         Exit Sub
                     End If
                     Dim hour As Single
@@ -331,8 +331,8 @@ Public Class GongZiForm
         With DataGridView2
             If e.RowIndex >= 0 Then
                 If e.ColumnIndex = 1 Then
-                    If Not IsNumeric(.Rows(e.RowIndex).Cells(1).Value) Then
-                        .Rows(e.RowIndex).Cells(1).Value = Nothing
+                    If Not IsNumeric(.Rows(e.RowIndex).Cells(1).Value) AndAlso .Rows(e.RowIndex).Cells(1).Value IsNot Nothing Then
+                        .Rows(e.RowIndex).Cells(1).Value = ""
                         Exit Sub
                     End If
                     Dim hour As Single

@@ -143,11 +143,15 @@ Public Class DialogTests
                                                     cells.Add(grid.Rows(0).Cells(1).FormattedValue)
                                                     grid.Rows(0).Cells(1).Value = "2"
                                                     cells.Add(grid.Rows(0).Cells(1).FormattedValue)
-                                                    grid.Rows(grid.NewRowIndex).Cells(0).Value = "一"
+                                                    grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
+                                                    grid.BeginEdit(True)
+                                                    grid.EditingControl.Text = "4"
+                                                    grid.EndEdit()
+                                                    cells.Add(grid.Rows(1).Cells(0).Value)
                                                     Program.Forms.BiaoZhunForm.Close()
                                                 End Sub),
             Answer(DialogResult.OK))
-        Assert.Equal(New Object() {"", "", "2"}, cells)
+        Assert.Equal(New Object() {"", "", "2", "4"}, cells)
         Assert.Equal({"上限小于下限！"}, Shown)
     End Sub
 
