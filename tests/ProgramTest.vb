@@ -16,6 +16,7 @@ Public MustInherit Class ProgramTest
     Private WithEvents Ticker As New Timer With {.Interval = 20}
     Private Deadline As Date
     Private Pending As Boolean
+    Private Window As GongZiForm
 
     Protected Sub New()
         IO.File.Delete(DataFile)
@@ -39,7 +40,6 @@ Public MustInherit Class ProgramTest
         Window.Show()
         Return Window
     End Function
-    Private Window As GongZiForm
 
     ''' <summary>
     ''' Runs the action, and meanwhile each step in turn once it is ready, from the message loop of
