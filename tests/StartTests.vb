@@ -13,10 +13,8 @@ Public Class StartTests
     <Fact>
     Sub StartOpensTheMainWindowOnTheDatabase()
         Given("INSERT INTO [VIP（一对一）] VALUES ('张三')")
-        Dim window As Form = New Start().MainFormMade()
-        Assert.Same(Program.Forms.GongZiForm, window)
-        window.Show()
-        With Program.Forms.GongZiForm
+        Assert.Same(Program.Forms.GongZiForm, New Start().MainFormMade())
+        With MainWindow()
             Assert.Equal("张三", .DataGridView1.Rows(0).Cells(0).Value)
             Assert.Equal(2, .DataGridView1.RowCount)
             Assert.Equal("三班", .DataGridView3.Rows(18).Cells(1).Value)
