@@ -33,9 +33,8 @@ Module DATAModule
 
     Public Sub Disconnect()                     '删除数据库连接
         Conn.Close()
-        ' Conn is Nothing from here on, so a later Connect fails inside its Try and ends the
-        ' program.
-        Conn = Nothing
+        ' A new, unopened connection takes the closed one's place, so a later Connect opens it.
+        Conn = New OleDbConnection
     End Sub
     '====================================================================
     '                                显示记录数
@@ -154,10 +153,14 @@ Module DATAModule
         Dim flag As Boolean = False
         Dim SqlStr As String
         Try
-            SqlStr = "select * from " & Biaoge & " where " & Ziduan1 & "<=" & Neirong & " and " & Neirong & "<=" & Ziduan2
+            SqlStr = "select * from " & Biaoge & " where " & Ziduan1 & "<=? and ?<=" & Ziduan2
             myDataSet = New DataSet
             myDataTable = New DataTable
             myDataAdapter = New OleDbDataAdapter(SqlStr, Conn)
+            ' Neirong goes in as a parameter, so a locale's decimal comma cannot break the SQL. CStr
+            ' keeps the Single's own digits: 0.1 and not 0.100000001.
+            myDataAdapter.SelectCommand.Parameters.AddWithValue("@p1", CDbl(CStr(Neirong)))
+            myDataAdapter.SelectCommand.Parameters.AddWithValue("@p2", CDbl(CStr(Neirong)))
             myDataAdapter.Fill(myDataTable)
             If myDataTable.Rows.Count = 1 Then flag = True
         Catch
@@ -171,10 +174,12 @@ Module DATAModule
         Try
             ' The lower bound is exclusive here, so in the same case 3000 matches only 0–3000 and
             ' gives True.
-            SqlStr = "select * from " & Biaoge & " where " & Ziduan1 & "<" & Neirong & " and " & Neirong & "<=" & Ziduan2
+            SqlStr = "select * from " & Biaoge & " where " & Ziduan1 & "<? and ?<=" & Ziduan2
             myDataSet = New DataSet
             myDataTable = New DataTable
             myDataAdapter = New OleDbDataAdapter(SqlStr, Conn)
+            myDataAdapter.SelectCommand.Parameters.AddWithValue("@p1", CDbl(CStr(Neirong)))
+            myDataAdapter.SelectCommand.Parameters.AddWithValue("@p2", CDbl(CStr(Neirong)))
             myDataAdapter.Fill(myDataTable)
             If myDataTable.Rows.Count = 1 Then flag = True
         Catch
@@ -244,6 +249,8 @@ Module DATAModule
                 End If
             End If
         Catch
+            ' A name that could not be saved is the caller's to know of.
+            Throw
         End Try
     End Sub
     '====================================================================
@@ -251,9 +258,8 @@ Module DATAModule
     '====================================================================
     Public Sub AddBiaoGe(ByVal BiaoGe As DataGridView)
         With BiaoGe
-            ' Freezes rows 4, 8, … 100; index 100 needs at least 101 rows, otherwise an exception
-            ' is raised here.
-            For i As Integer = 1 To 100
+            ' Freezes rows 4, 8, … up to 100, as far as the grid has rows.
+            For i As Integer = 1 To Math.Min(100, .RowCount - 1)
                 If (i Mod 4) = 0 Then
                     .Rows(i).Frozen = True
                 End If

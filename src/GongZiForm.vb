@@ -286,10 +286,11 @@ Public Class GongZiForm
         With DataGridView1
             If e.RowIndex >= 0 Then
                 If e.ColumnIndex = 1 Then
-                    ' Non-numeric hours are wiped so that no count is computed from them. Mono's
-                    ' DataGridView reads Nothing from its new row while a value is set there; wiping
-                    ' that would erase the value and raise this event again.
-                    If Not IsNumeric(.Rows(e.RowIndex).Cells(1).Value) AndAlso .Rows(e.RowIndex).Cells(1).Value IsNot Nothing Then
+                    ' Non-numeric hours are wiped; the wipe raises this event again, and the blank
+                    ' then clears the count and the totals like any hours in no range. Mono's
+                    ' DataGridView reads Nothing from its new row while a value is set there; that
+                    ' too is left as it is, as wiping it would erase the value.
+                    If Not IsNumeric(.Rows(e.RowIndex).Cells(1).Value) AndAlso Convert.ToString(.Rows(e.RowIndex).Cells(1).Value) <> "" Then
                         .Rows(e.RowIndex).Cells(1).Value = ""
                         Exit Sub
                     End If
@@ -331,7 +332,7 @@ Public Class GongZiForm
         With DataGridView2
             If e.RowIndex >= 0 Then
                 If e.ColumnIndex = 1 Then
-                    If Not IsNumeric(.Rows(e.RowIndex).Cells(1).Value) AndAlso .Rows(e.RowIndex).Cells(1).Value IsNot Nothing Then
+                    If Not IsNumeric(.Rows(e.RowIndex).Cells(1).Value) AndAlso Convert.ToString(.Rows(e.RowIndex).Cells(1).Value) <> "" Then
                         .Rows(e.RowIndex).Cells(1).Value = ""
                         Exit Sub
                     End If
@@ -521,9 +522,9 @@ Public Class GongZiForm
         End Try
     End Sub
     Private Sub RenShuTextBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles RenShuTextBox1.LostFocus, RenShuTextBox2.LostFocus, RenShuTextBox3.LostFocus, RenShuTextBox4.LostFocus
-        ' Only subtotal boxes 1 to 4 are summed here, unrounded. The result overwrites the
+        ' All six subtotal boxes are summed here, unrounded. The result overwrites the
         ' grid-based grand total.
-        RenShuTextBox.Text = Val(RenShuTextBox1.Text) + Val(RenShuTextBox2.Text) + Val(RenShuTextBox3.Text) + Val(RenShuTextBox4.Text)
+        RenShuTextBox.Text = Val(RenShuTextBox1.Text) + Val(RenShuTextBox2.Text) + Val(RenShuTextBox3.Text) + Val(RenShuTextBox4.Text) + Val(RenShuTextBox5.Text) + Val(RenShuTextBox6.Text)
     End Sub
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 

@@ -7,6 +7,14 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Sub ConnectOpensTheDatabaseAgainAfterDisconnect()
+        Disconnect()
+        ' A "数据库丢失" box here is closed at Run's deadline, and the program then ends.
+        Run(Sub() Connect())
+        Assert.True(Find_cz("密码", "名称", "控制面板"))
+    End Sub
+
+    <Fact>
     Sub FindBindsItsValueToTheQuestionMark()
         Assert.True(Find_cz("社保比例设置", "名称", "单位"))
         Assert.Equal("单位", myDataTable.Rows(0).Item(0))
@@ -38,5 +46,19 @@ Public Class DataTests
         BaoCunName("4人导师小班（高中）", "姓名", "李四")
         Read_cz("4人导师小班（高中）")
         Assert.Equal({"李四"}, From row As DataRow In myDataTable.Rows Select row.Item(0))
+    End Sub
+
+    <Fact>
+    Sub ANameThatTheTableRefusesIsReportedToTheCaller()
+        Given("CREATE TABLE 名单 (姓名 TEXT, 编号 INTEGER NOT NULL)")
+        Assert.ThrowsAny(Of Exception)(Sub() BaoCunName("名单", "姓名", "李四"))
+    End Sub
+
+    <Fact>
+    Sub FreezingRowsStopsAtTheGridsLastRow()
+        Using grid As New DataGridView With {.ColumnCount = 1, .RowCount = 10}
+            AddBiaoGe(grid)
+            Assert.True(grid.Rows(8).Frozen)
+        End Using
     End Sub
 End Class

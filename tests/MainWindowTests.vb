@@ -48,9 +48,16 @@ Public Class MainWindowTests
         With MainWindow()
             .DataGridView1.Rows(0).Cells(1).Value = "9"
             Assert.Equal("", .DataGridView1.Rows(0).Cells(2).Value)
+            ' Hours replaced by text or by a blank take their count and totals with them.
+            .DataGridView2.Rows(0).Cells(1).Value = "1"
             .DataGridView2.Rows(0).Cells(1).Value = "两小时"
             Assert.Equal("", .DataGridView2.Rows(0).Cells(1).FormattedValue)
+            Assert.Equal("", .DataGridView2.Rows(0).Cells(2).FormattedValue)
             Assert.Equal("", .RenShuTextBox2.Text)
+            .DataGridView1.Rows(1).Cells(1).Value = "2"
+            .DataGridView1.Rows(1).Cells(1).Value = ""
+            Assert.Equal("", .DataGridView1.Rows(1).Cells(2).FormattedValue)
+            Assert.Equal("0", .RenShuTextBox.Text)
         End With
     End Sub
 
@@ -69,13 +76,14 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Sub LeavingASubtotalBoxSumsTheFirstFour()
+    Sub LeavingASubtotalBoxSumsAllSix()
         With MainWindow()
             .RenShuTextBox1.Text = "1.5"
             .RenShuTextBox4.Text = "2"
             .RenShuTextBox5.Text = "7"
+            .RenShuTextBox6.Text = "1"
             Raise(.RenShuTextBox1, "OnLostFocus", EventArgs.Empty)
-            Assert.Equal("3.5", .RenShuTextBox.Text)
+            Assert.Equal("11.5", .RenShuTextBox.Text)
         End With
     End Sub
 

@@ -21,8 +21,6 @@ Public MustInherit Class ProgramTest
     Protected Sub New()
         IO.File.Delete(DataFile)
         Given(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data.sql")))
-        ' Disconnect leaves Conn Nothing, as the program ends after it; each test starts anew.
-        Conn = Activator.CreateInstance(GetType(DATAModule).GetField("Conn").FieldType)
     End Sub
 
     ''' <summary>Runs SQL on Data.mdb before the program opens it.</summary>
