@@ -1,4 +1,4 @@
-''' <summary>The data rules that every job rests on, through DATAModule.</summary>
+''' <summary>The data rules that the program rests on, through DATAModule.</summary>
 Public Class DataTests
     Inherits ProgramTest
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 8 to 12: the dialogs that the main window's menu opens.</summary>
+''' <summary>The dialogs that the main window's menu opens.</summary>
 Public Class DialogTests
     Inherits ProgramTest
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 to 7 of the main window, through GongZiForm as the program loads it.</summary>
+''' <summary>The main window, through GongZiForm as the program loads it.</summary>
 Public Class MainWindowTests
     Inherits ProgramTest
 
