@@ -310,18 +310,18 @@ Public Class GongZiForm
                     JiSuanRenShu(RenShuTextBox1, DataGridView1)
                     ' The grand total is recomputed from the count columns of all six grids, not
                     ' from the subtotal boxes. Any grid's edit therefore reflects every tab.
-                    Dim intTmpValue As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
-                    If InStr(intTmpValue, ".") = 0 Then
-                        RenShuTextBox.Text = intTmpValue
+                    Dim zongRenShu As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
+                    If InStr(zongRenShu, ".") = 0 Then
+                        RenShuTextBox.Text = zongRenShu
                     Else
-                        Dim XiaoShuDianIndex As Integer = InStr(intTmpValue, ".")
+                        Dim XiaoShuDianIndex As Integer = InStr(zongRenShu, ".")
                         ' Math.Round rounds halves to the even number, so 2.5 would become 2.
                         ' Adding 0.1 when the first decimal digit is 5 makes a half round up
                         ' instead. For example, 2.5 becomes 2.6, which rounds to 3.
-                        If Val(Mid(intTmpValue, XiaoShuDianIndex + 1, 1)) = 5 Then
-                            RenShuTextBox.Text = Math.Round(intTmpValue + 0.1)
+                        If Val(Mid(zongRenShu, XiaoShuDianIndex + 1, 1)) = 5 Then
+                            RenShuTextBox.Text = Math.Round(zongRenShu + 0.1)
                         Else
-                            RenShuTextBox.Text = Math.Round(intTmpValue)
+                            RenShuTextBox.Text = Math.Round(zongRenShu)
                         End If
                     End If
                 End If
@@ -349,15 +349,15 @@ Public Class GongZiForm
                         .Rows(e.RowIndex).Cells(2).Value = renshu
                     End If
                     JiSuanRenShu(RenShuTextBox2, DataGridView2)
-                    Dim intTmpValue As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
-                    If InStr(intTmpValue, ".") = 0 Then
-                        RenShuTextBox.Text = intTmpValue
+                    Dim zongRenShu As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
+                    If InStr(zongRenShu, ".") = 0 Then
+                        RenShuTextBox.Text = zongRenShu
                     Else
-                        Dim XiaoShuDianIndex As Integer = InStr(intTmpValue, ".")
-                        If Val(Mid(intTmpValue, XiaoShuDianIndex + 1, 1)) = 5 Then
-                            RenShuTextBox.Text = Math.Round(intTmpValue + 0.1)
+                        Dim XiaoShuDianIndex As Integer = InStr(zongRenShu, ".")
+                        If Val(Mid(zongRenShu, XiaoShuDianIndex + 1, 1)) = 5 Then
+                            RenShuTextBox.Text = Math.Round(zongRenShu + 0.1)
                         Else
-                            RenShuTextBox.Text = Math.Round(intTmpValue)
+                            RenShuTextBox.Text = Math.Round(zongRenShu)
                         End If
                     End If
                 End If
@@ -382,15 +382,15 @@ Public Class GongZiForm
                         .Rows(e.RowIndex).Cells(2).Value = renshu
                     End If
                     JiSuanRenShu(RenShuTextBox3, DataGridView3)
-                    Dim intTmpValue As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
-                    If InStr(intTmpValue, ".") = 0 Then
-                        RenShuTextBox.Text = intTmpValue
+                    Dim zongRenShu As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
+                    If InStr(zongRenShu, ".") = 0 Then
+                        RenShuTextBox.Text = zongRenShu
                     Else
-                        Dim XiaoShuDianIndex As Integer = InStr(intTmpValue, ".")
-                        If Val(Mid(intTmpValue, XiaoShuDianIndex + 1, 1)) = 5 Then
-                            RenShuTextBox.Text = Math.Round(intTmpValue + 0.1)
+                        Dim XiaoShuDianIndex As Integer = InStr(zongRenShu, ".")
+                        If Val(Mid(zongRenShu, XiaoShuDianIndex + 1, 1)) = 5 Then
+                            RenShuTextBox.Text = Math.Round(zongRenShu + 0.1)
                         Else
-                            RenShuTextBox.Text = Math.Round(intTmpValue)
+                            RenShuTextBox.Text = Math.Round(zongRenShu)
                         End If
                     End If
                 End If
@@ -417,15 +417,15 @@ Public Class GongZiForm
                         .Rows(e.RowIndex).Cells(2).Value = renshu
                     End If
                     JiSuanRenShu(RenShuTextBox4, DataGridView4)
-                    Dim intTmpValue As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
-                    If InStr(intTmpValue, ".") = 0 Then
-                        RenShuTextBox.Text = intTmpValue
+                    Dim zongRenShu As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
+                    If InStr(zongRenShu, ".") = 0 Then
+                        RenShuTextBox.Text = zongRenShu
                     Else
-                        Dim XiaoShuDianIndex As Integer = InStr(intTmpValue, ".")
-                        If Val(Mid(intTmpValue, XiaoShuDianIndex + 1, 1)) = 5 Then
-                            RenShuTextBox.Text = Math.Round(intTmpValue + 0.1)
+                        Dim XiaoShuDianIndex As Integer = InStr(zongRenShu, ".")
+                        If Val(Mid(zongRenShu, XiaoShuDianIndex + 1, 1)) = 5 Then
+                            RenShuTextBox.Text = Math.Round(zongRenShu + 0.1)
                         Else
-                            RenShuTextBox.Text = Math.Round(intTmpValue)
+                            RenShuTextBox.Text = Math.Round(zongRenShu)
                         End If
                     End If
                 End If
@@ -553,15 +553,15 @@ Public Class GongZiForm
                         .Rows(e.RowIndex).Cells(2).Value = renshu
                     End If
                     JiSuanRenShu(RenShuTextBox5, DataGridView5)
-                    Dim intTmpValue As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
-                    If InStr(intTmpValue, ".") = 0 Then
-                        RenShuTextBox.Text = intTmpValue
+                    Dim zongRenShu As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
+                    If InStr(zongRenShu, ".") = 0 Then
+                        RenShuTextBox.Text = zongRenShu
                     Else
-                        Dim XiaoShuDianIndex As Integer = InStr(intTmpValue, ".")
-                        If Val(Mid(intTmpValue, XiaoShuDianIndex + 1, 1)) = 5 Then
-                            RenShuTextBox.Text = Math.Round(intTmpValue + 0.1)
+                        Dim XiaoShuDianIndex As Integer = InStr(zongRenShu, ".")
+                        If Val(Mid(zongRenShu, XiaoShuDianIndex + 1, 1)) = 5 Then
+                            RenShuTextBox.Text = Math.Round(zongRenShu + 0.1)
                         Else
-                            RenShuTextBox.Text = Math.Round(intTmpValue)
+                            RenShuTextBox.Text = Math.Round(zongRenShu)
                         End If
                     End If
                 End If
@@ -588,15 +588,15 @@ Public Class GongZiForm
                         .Rows(e.RowIndex).Cells(2).Value = renshu
                     End If
                     JiSuanRenShu(RenShuTextBox6, DataGridView6)
-                    Dim intTmpValue As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
-                    If InStr(intTmpValue, ".") = 0 Then
-                        RenShuTextBox.Text = intTmpValue
+                    Dim zongRenShu As Single = JiSuanRenShu1(DataGridView1) + JiSuanRenShu1(DataGridView2) + JiSuanRenShu1(DataGridView3) + JiSuanRenShu1(DataGridView4) + JiSuanRenShu1(DataGridView5) + JiSuanRenShu1(DataGridView6)
+                    If InStr(zongRenShu, ".") = 0 Then
+                        RenShuTextBox.Text = zongRenShu
                     Else
-                        Dim XiaoShuDianIndex As Integer = InStr(intTmpValue, ".")
-                        If Val(Mid(intTmpValue, XiaoShuDianIndex + 1, 1)) = 5 Then
-                            RenShuTextBox.Text = Math.Round(intTmpValue + 0.1)
+                        Dim XiaoShuDianIndex As Integer = InStr(zongRenShu, ".")
+                        If Val(Mid(zongRenShu, XiaoShuDianIndex + 1, 1)) = 5 Then
+                            RenShuTextBox.Text = Math.Round(zongRenShu + 0.1)
                         Else
-                            RenShuTextBox.Text = Math.Round(intTmpValue)
+                            RenShuTextBox.Text = Math.Round(zongRenShu)
                         End If
                     End If
                 End If
