@@ -92,11 +92,11 @@ Public Class GongZiForm
         End With
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim shuju As Single
+        Dim yichugongzi As Single
         Dim shebao1 As Single
-        Dim shebao2 As Single        'shuju为溢出人数的数据，shebao1为单位缴纳，shebao2为个人缴纳'
+        Dim shebao2 As Single        'yichugongzi为溢出人数的工资，shebao1为单位缴纳，shebao2为个人缴纳'
         Dim Renshu As Single
-        shuju = 0
+        yichugongzi = 0
         ' Only the name column of these four grids is written back. DataGridView3 and
         ' DataGridView4 keep their fixed class layout and are not saved.
         SaveData(DataGridView1, "VIP（一对一）")
@@ -111,18 +111,18 @@ Public Class GongZiForm
             Renshu = Int(Renshu) + 1
         Else : Renshu = Renshu
         End If
-        Dim renshu1 As Single
+        Dim jibengongzi As Single
         Dim jixiao As Single
         ' The base and performance row is read after SaveData, which reuses the same myDataTable.
         ' This read must come after the saves and before the values are used.
         Read_cz("基本工资及绩效设置")
         If ComboBox1.Text = "试用期" Then
-            ' Column 0 or 1 is read as renshu1 and column 2 or 3 as the performance amount. Which
-            ' pair is read depends on the probation choice.
-            renshu1 = myDataTable.Rows(0).Item(0)
+            ' Column 0 or 1 is read as the base pay and column 2 or 3 as the performance amount.
+            ' Which pair is read depends on the probation choice.
+            jibengongzi = myDataTable.Rows(0).Item(0)
             jixiao = myDataTable.Rows(0).Item(2)
         Else
-            renshu1 = myDataTable.Rows(0).Item(1)
+            jibengongzi = myDataTable.Rows(0).Item(1)
             jixiao = myDataTable.Rows(0).Item(3)
         End If
         SxRead_cz("溢出人数计算方法", "溢出工资")
@@ -143,10 +143,10 @@ Public Class GongZiForm
             ' Worked example: with tiers 1 to 10 at rate a and 11 to 20 at rate b, 15 heads give
             ' 10*a + 5*b.
             If Renshu <= shuliang Then
-                shuju = shuju + (Renshu * myDataTable.Rows(i).Item(2))
+                yichugongzi = yichugongzi + (Renshu * myDataTable.Rows(i).Item(2))
                 Exit For
             Else
-                shuju = shuju + (shuliang * myDataTable.Rows(i).Item(2))
+                yichugongzi = yichugongzi + (shuliang * myDataTable.Rows(i).Item(2))
                 Renshu = Renshu - shuliang
             End If
         Next
@@ -170,14 +170,14 @@ Public Class GongZiForm
         ' Any selection other than 试用期 counts as regular staff. On probation no social insurance
         ' is deducted, so the breakdown ends in "-0".
         If ComboBox1.Text = "试用期" Then
-            GongZiTextBox.Text = "￥" & CStr(renshu1 + jixiao + shuju)
-            MingXiLabel.Text = "=" & CStr(renshu1) & " +" & CStr(jixiao) & " +" & CStr(shuju) & " -0"
+            GongZiTextBox.Text = "￥" & CStr(jibengongzi + jixiao + yichugongzi)
+            MingXiLabel.Text = "=" & CStr(jibengongzi) & " +" & CStr(jixiao) & " +" & CStr(yichugongzi) & " -0"
             GSLabel.Text = ""
         Else
             ' For regular staff, pay is base plus performance plus overflow, minus the personal
             ' share. MingXiLabel shows those same terms in that order.
-            GongZiTextBox.Text = "￥" & CStr(renshu1 + jixiao + shuju - shebao2)
-            MingXiLabel.Text = "=" & CStr(renshu1) & " +" & CStr(jixiao) & " +" & CStr(shuju) & " -" & CStr(shebao2)
+            GongZiTextBox.Text = "￥" & CStr(jibengongzi + jixiao + yichugongzi - shebao2)
+            MingXiLabel.Text = "=" & CStr(jibengongzi) & " +" & CStr(jixiao) & " +" & CStr(yichugongzi) & " -" & CStr(shebao2)
             GSLabel.Text = "/+" & CStr(shebao1) & " RMB"
         End If
     End Sub
