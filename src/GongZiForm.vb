@@ -109,7 +109,6 @@ Public Class GongZiForm
         ' applied. For example, 7.2 becomes 8, while 7 stays 7.
         If Int(Renshu) < Renshu Then
             Renshu = Int(Renshu) + 1
-        Else : Renshu = Renshu
         End If
         Dim jibengongzi As Single
         Dim jixiao As Single
@@ -170,15 +169,15 @@ Public Class GongZiForm
         ' Any selection other than 试用期 counts as regular staff. On probation no social insurance
         ' is deducted, so the breakdown ends in "-0".
         If ComboBox1.Text = "试用期" Then
-            GongZiTextBox.Text = "￥" & CStr(jibengongzi + jixiao + yichugongzi)
-            MingXiLabel.Text = "=" & CStr(jibengongzi) & " +" & CStr(jixiao) & " +" & CStr(yichugongzi) & " -0"
+            GongZiTextBox.Text = "￥" & (jibengongzi + jixiao + yichugongzi)
+            MingXiLabel.Text = "=" & jibengongzi & " +" & jixiao & " +" & yichugongzi & " -0"
             GSLabel.Text = ""
         Else
             ' For regular staff, pay is base plus performance plus overflow, minus the personal
             ' share. MingXiLabel shows those same terms in that order.
-            GongZiTextBox.Text = "￥" & CStr(jibengongzi + jixiao + yichugongzi - shebao2)
-            MingXiLabel.Text = "=" & CStr(jibengongzi) & " +" & CStr(jixiao) & " +" & CStr(yichugongzi) & " -" & CStr(shebao2)
-            GSLabel.Text = "/+" & CStr(shebao1) & " RMB"
+            GongZiTextBox.Text = "￥" & (jibengongzi + jixiao + yichugongzi - shebao2)
+            MingXiLabel.Text = "=" & jibengongzi & " +" & jixiao & " +" & yichugongzi & " -" & shebao2
+            GSLabel.Text = "/+" & shebao1 & " RMB"
         End If
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
