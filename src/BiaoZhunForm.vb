@@ -188,7 +188,7 @@ Public Class BiaoZhunForm
                 If Trim(.Rows(i).Cells(0).Value) <> "" Then
                     ' The command builder gives the adapter its INSERT command. It must exist
                     ' before Update is called.
-                    Dim mybd1 As New OleDbCommandBuilder(myDataAdapter)
+                    Dim myCommandBuilder As New OleDbCommandBuilder(myDataAdapter)
                     Dim myNewRow As DataRow = myDataTable.NewRow
                     ' Val turns text it cannot read into 0, so a half-filled row is saved with
                     ' zeros.
@@ -213,7 +213,7 @@ Public Class BiaoZhunForm
             Read_cz(BiaoGe)
             For i = 0 To .RowCount - 1 '注意：表格最后有一行空行，这个不能保存进去。
                 If Trim(.Rows(i).Cells(0).Value) <> "" Then
-                    Dim mybd1 As New OleDbCommandBuilder(myDataAdapter)
+                    Dim myCommandBuilder As New OleDbCommandBuilder(myDataAdapter)
                     Dim myNewRow As DataRow = myDataTable.NewRow
                     myNewRow.Item(0) = Val(.Rows(i).Cells(0).Value)
                     myNewRow.Item(1) = Val(.Rows(i).Cells(1).Value)
@@ -234,7 +234,7 @@ Public Class BiaoZhunForm
             Read_cz(BiaoGe)
             For i = 0 To .RowCount - 1 '注意：表格最后有一行空行，这个不能保存进去。
                 If Trim(.Rows(i).Cells(0).Value) <> "" Then
-                    Dim mybd1 As New OleDbCommandBuilder(myDataAdapter)
+                    Dim myCommandBuilder As New OleDbCommandBuilder(myDataAdapter)
                     Dim myNewRow As DataRow = myDataTable.NewRow
                     myNewRow.Item(0) = Val(.Rows(i).Cells(0).Value)
                     myNewRow.Item(1) = Val(.Rows(i).Cells(1).Value)
@@ -251,7 +251,7 @@ Public Class BiaoZhunForm
         ' Rows(0).
         Del_cz(BiaoGe)
         Read_cz(BiaoGe)
-        Dim mybd1 As New OleDbCommandBuilder(myDataAdapter)
+        Dim myCommandBuilder As New OleDbCommandBuilder(myDataAdapter)
         Dim myNewRow As DataRow = myDataTable.NewRow
         myNewRow.Item(0) = Val(GZTextBox1.Text)
         myNewRow.Item(1) = Val(GZTextBox2.Text)
@@ -264,7 +264,7 @@ Public Class BiaoZhunForm
     Private Sub SaveSheBao(ByVal BiaoGe As String)
         Dim i As Integer
         If Find_cz(BiaoGe, "名称", "个人") = True Then
-            Dim mybd5 As New OleDbCommandBuilder(myDataAdapter)
+            Dim myCommandBuilder As New OleDbCommandBuilder(myDataAdapter)
             myDataTable.Rows(0).Item(1) = Val(TextBox1.Text)
             myDataTable.Rows(0).Item(2) = Val(TextBox2.Text)
             myDataTable.Rows(0).Item(3) = Val(TextBox3.Text)
@@ -284,7 +284,7 @@ Public Class BiaoZhunForm
         End If
 
         If Find_cz(BiaoGe, "名称", "单位") = True Then
-            Dim mybd5 As New OleDbCommandBuilder(myDataAdapter)
+            Dim myCommandBuilder As New OleDbCommandBuilder(myDataAdapter)
             myDataTable.Rows(0).Item(1) = Val(DWTextBox1.Text)
             myDataTable.Rows(0).Item(2) = Val(DWTextBox2.Text)
             myDataTable.Rows(0).Item(3) = Val(DWTextBox3.Text)

@@ -238,7 +238,7 @@ Module DATAModule
                 ' and the command builder makes the insert from it. No-match leaves the table
                 ' empty, and duplicates are not added.
                 If Find_cz(Biaoge, Ziduan, Neirong) = False Then
-                    Dim Sqlstr As New OleDbCommandBuilder(myDataAdapter)
+                    Dim myCommandBuilder As New OleDbCommandBuilder(myDataAdapter)
                     Dim dtNewRow As DataRow
                     dtNewRow = myDataTable.NewRow
                     ' Only the first column is filled; the others stay at their defaults.

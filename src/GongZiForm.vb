@@ -468,7 +468,7 @@ Public Class GongZiForm
             Read_cz(BiaoGe)
             For IntNumber = 0 To (.RowCount - 1)
                 If Trim(.Rows(IntNumber).Cells(0).Value) <> "" Then
-                    Dim DSource As New OleDbCommandBuilder(myDataAdapter)
+                    Dim myCommandBuilder As New OleDbCommandBuilder(myDataAdapter)
                     Dim DRow As DataRow
                     DRow = myDataTable.NewRow
                     DRow(0) = .Rows(IntNumber).Cells(0).Value

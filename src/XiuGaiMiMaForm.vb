@@ -6,7 +6,7 @@ Public Class XiuGaiMiMaForm
         If (Find_cz("密码", "名称", "控制面板")) Then
             If (myDataTable.Rows(0).Item(1) = OldTextBox.Text) Then
                 If NewTextBox1.Text = NewTextBox2.Text Then
-                    Dim mycb As New OleDbCommandBuilder(myDataAdapter)
+                    Dim myCommandBuilder As New OleDbCommandBuilder(myDataAdapter)
                     myDataTable.Rows(0).Item(1) = NewTextBox1.Text
                     myDataAdapter.Update(myDataTable)
                     MessageBox.Show("修改成功！", "提示", MessageBoxButtons.OK, MessageBoxIcon.Information)
