@@ -487,8 +487,8 @@ Public Class GongZiForm
         PassWordForm.ShowDialog()
     End Sub
     Private Sub RenShuTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RenShuTextBox.KeyPress
-        ' The allowed keys are digits, backspace (8), minus (45) and decimal point (46).
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = Chr(45)) Or (e.KeyChar = Chr(46)) Then
+        ' The allowed keys are digits, backspace, minus and decimal point.
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = "-") Or (e.KeyChar = ".") Then
             e.Handled = False
         Else
             e.Handled = True
