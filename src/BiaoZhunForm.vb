@@ -296,7 +296,7 @@ Public Class BiaoZhunForm
             If i = 0 Then
                 myDataTable.Rows(0).Item(7) = Val(DWTextBox7.Text)
             Else
-                myDataTable.Rows(0).Item(7) = Val(Microsoft.VisualBasic.Left((DWTextBox7.Text), i - 1))
+                myDataTable.Rows(0).Item(7) = Val(Microsoft.VisualBasic.Left(DWTextBox7.Text, i - 1))
             End If
             ' Both rows take the contribution base from the single JSTextBox.
             myDataTable.Rows(0).Item(8) = Val(JSTextBox.Text)
